@@ -97,8 +97,10 @@ Public Class frm_updateproduct_mitania
                 Dim product_image_path As String = "pictures/" & current_id & ".jpg"
                 If (System.IO.File.Exists(product_image_path) = True) Then
                     ' The picture box's image is disposed before the delete, since an image still
-                    ' open on that file could keep it from being removed.
+                    ' open on that file could keep it from being removed, and taken out of the box,
+                    ' which would otherwise fail to paint it.
                     pic_product.BackgroundImage.Dispose()
+                    pic_product.BackgroundImage = Nothing
                     System.IO.File.Delete(product_image_path)
                 End If
                 Beep()
