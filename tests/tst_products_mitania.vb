@@ -104,7 +104,8 @@ Public Class tst_products_mitania
         update_form.txt_ins_price.Text = "15.25"
         update_form.txt_ins_qty.Text = "4"
         click_answering(update_form.btn_update, DialogResult.OK)
-        Assert.Equal({"O'Neil", "15.25", "4"}, {product_901()("FLD_PRODUCT_NAME"), product_901()("FLD_PRICE").ToString(), product_901()("FLD_QUANTITY").ToString()})
+        Dim row As DataRow = product_901()
+        Assert.Equal({"O'Neil", "15.25", "4"}, {row("FLD_PRODUCT_NAME"), row("FLD_PRICE").ToString(), row("FLD_QUANTITY").ToString()})
         For Each grid In {forms.frm_productdetails_mitania.grd_product, update_form.grd_product}
             Assert.Equal("O'Neil", grid.Item(1, ids(grid).IndexOf("901")).Value)
         Next
