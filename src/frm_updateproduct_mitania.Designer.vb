@@ -37,7 +37,7 @@ Partial Class frm_updateproduct_mitania
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.lbl_insert = New System.Windows.Forms.Label()
+        Me.lbl_updatedelete = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.btn_back = New System.Windows.Forms.Button()
         Me.grd_product = New System.Windows.Forms.DataGridView()
@@ -198,16 +198,16 @@ Partial Class frm_updateproduct_mitania
         Me.Label4.TabIndex = 70
         Me.Label4.Text = "Name:"
         '
-        'lbl_insert
+        'lbl_updatedelete
         '
-        Me.lbl_insert.AutoSize = True
-        Me.lbl_insert.BackColor = System.Drawing.Color.White
-        Me.lbl_insert.Font = New System.Drawing.Font("Lucida Bright", 27.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbl_insert.Location = New System.Drawing.Point(435, 57)
-        Me.lbl_insert.Name = "lbl_insert"
-        Me.lbl_insert.Size = New System.Drawing.Size(337, 42)
-        Me.lbl_insert.TabIndex = 61
-        Me.lbl_insert.Text = "UPDATE/DELETE"
+        Me.lbl_updatedelete.AutoSize = True
+        Me.lbl_updatedelete.BackColor = System.Drawing.Color.White
+        Me.lbl_updatedelete.Font = New System.Drawing.Font("Lucida Bright", 27.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_updatedelete.Location = New System.Drawing.Point(435, 57)
+        Me.lbl_updatedelete.Name = "lbl_updatedelete"
+        Me.lbl_updatedelete.Size = New System.Drawing.Size(337, 42)
+        Me.lbl_updatedelete.TabIndex = 61
+        Me.lbl_updatedelete.Text = "UPDATE/DELETE"
         '
         'Label6
         '
@@ -330,7 +330,7 @@ Partial Class frm_updateproduct_mitania
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.lbl_insert)
+        Me.Controls.Add(Me.lbl_updatedelete)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.btn_back)
         Me.Controls.Add(Me.grd_product)
@@ -362,7 +362,7 @@ Partial Class frm_updateproduct_mitania
     Friend WithEvents Label5 As Label
     Friend WithEvents Label3 As Label
     Friend WithEvents Label4 As Label
-    Friend WithEvents lbl_insert As Label
+    Friend WithEvents lbl_updatedelete As Label
     Friend WithEvents Label6 As Label
     Friend WithEvents btn_back As Button
     Friend WithEvents grd_product As DataGridView
