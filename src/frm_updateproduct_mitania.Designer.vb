@@ -22,16 +22,16 @@ Partial Class frm_updateproduct_mitania
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.txt_ins_color = New System.Windows.Forms.RichTextBox()
-        Me.txt_ins_brand = New System.Windows.Forms.RichTextBox()
-        Me.txt_ins_qty = New System.Windows.Forms.RichTextBox()
+        Me.txt_color = New System.Windows.Forms.RichTextBox()
+        Me.txt_brand = New System.Windows.Forms.RichTextBox()
+        Me.txt_qty = New System.Windows.Forms.RichTextBox()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
-        Me.txt_ins_price = New System.Windows.Forms.RichTextBox()
-        Me.txt_ins_desc = New System.Windows.Forms.RichTextBox()
-        Me.txt_ins_name = New System.Windows.Forms.RichTextBox()
-        Me.txt_ins_id = New System.Windows.Forms.Label()
+        Me.txt_price = New System.Windows.Forms.RichTextBox()
+        Me.txt_desc = New System.Windows.Forms.RichTextBox()
+        Me.txt_name = New System.Windows.Forms.RichTextBox()
+        Me.lbl_id = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
@@ -51,32 +51,32 @@ Partial Class frm_updateproduct_mitania
         CType(Me.pic_product, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'txt_ins_color
+        'txt_color
         '
-        Me.txt_ins_color.Font = New System.Drawing.Font("Lucida Bright", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt_ins_color.Location = New System.Drawing.Point(740, 368)
-        Me.txt_ins_color.Name = "txt_ins_color"
-        Me.txt_ins_color.Size = New System.Drawing.Size(126, 28)
-        Me.txt_ins_color.TabIndex = 77
-        Me.txt_ins_color.Text = ""
+        Me.txt_color.Font = New System.Drawing.Font("Lucida Bright", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_color.Location = New System.Drawing.Point(740, 368)
+        Me.txt_color.Name = "txt_color"
+        Me.txt_color.Size = New System.Drawing.Size(126, 28)
+        Me.txt_color.TabIndex = 77
+        Me.txt_color.Text = ""
         '
-        'txt_ins_brand
+        'txt_brand
         '
-        Me.txt_ins_brand.Font = New System.Drawing.Font("Lucida Bright", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt_ins_brand.Location = New System.Drawing.Point(748, 334)
-        Me.txt_ins_brand.Name = "txt_ins_brand"
-        Me.txt_ins_brand.Size = New System.Drawing.Size(118, 28)
-        Me.txt_ins_brand.TabIndex = 76
-        Me.txt_ins_brand.Text = ""
+        Me.txt_brand.Font = New System.Drawing.Font("Lucida Bright", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_brand.Location = New System.Drawing.Point(748, 334)
+        Me.txt_brand.Name = "txt_brand"
+        Me.txt_brand.Size = New System.Drawing.Size(118, 28)
+        Me.txt_brand.TabIndex = 76
+        Me.txt_brand.Text = ""
         '
-        'txt_ins_qty
+        'txt_qty
         '
-        Me.txt_ins_qty.Font = New System.Drawing.Font("Lucida Bright", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt_ins_qty.Location = New System.Drawing.Point(762, 413)
-        Me.txt_ins_qty.Name = "txt_ins_qty"
-        Me.txt_ins_qty.Size = New System.Drawing.Size(104, 23)
-        Me.txt_ins_qty.TabIndex = 75
-        Me.txt_ins_qty.Text = ""
+        Me.txt_qty.Font = New System.Drawing.Font("Lucida Bright", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_qty.Location = New System.Drawing.Point(762, 413)
+        Me.txt_qty.Name = "txt_qty"
+        Me.txt_qty.Size = New System.Drawing.Size(104, 23)
+        Me.txt_qty.TabIndex = 75
+        Me.txt_qty.Text = ""
         '
         'Label9
         '
@@ -104,44 +104,44 @@ Partial Class frm_updateproduct_mitania
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         '
-        'txt_ins_price
+        'txt_price
         '
-        Me.txt_ins_price.Font = New System.Drawing.Font("Lucida Bright", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt_ins_price.Location = New System.Drawing.Point(558, 363)
-        Me.txt_ins_price.Name = "txt_ins_price"
-        Me.txt_ins_price.Size = New System.Drawing.Size(90, 33)
-        Me.txt_ins_price.TabIndex = 74
-        Me.txt_ins_price.Text = ""
+        Me.txt_price.Font = New System.Drawing.Font("Lucida Bright", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_price.Location = New System.Drawing.Point(558, 363)
+        Me.txt_price.Name = "txt_price"
+        Me.txt_price.Size = New System.Drawing.Size(90, 33)
+        Me.txt_price.TabIndex = 74
+        Me.txt_price.Text = ""
         '
-        'txt_ins_desc
+        'txt_desc
         '
-        Me.txt_ins_desc.Font = New System.Drawing.Font("Lucida Bright", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt_ins_desc.Location = New System.Drawing.Point(436, 439)
-        Me.txt_ins_desc.Name = "txt_ins_desc"
-        Me.txt_ins_desc.Size = New System.Drawing.Size(430, 129)
-        Me.txt_ins_desc.TabIndex = 73
-        Me.txt_ins_desc.Text = ""
+        Me.txt_desc.Font = New System.Drawing.Font("Lucida Bright", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_desc.Location = New System.Drawing.Point(436, 439)
+        Me.txt_desc.Name = "txt_desc"
+        Me.txt_desc.Size = New System.Drawing.Size(430, 129)
+        Me.txt_desc.TabIndex = 73
+        Me.txt_desc.Text = ""
         '
-        'txt_ins_name
+        'txt_name
         '
-        Me.txt_ins_name.Font = New System.Drawing.Font("Lucida Bright", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt_ins_name.Location = New System.Drawing.Point(436, 158)
-        Me.txt_ins_name.Name = "txt_ins_name"
-        Me.txt_ins_name.Size = New System.Drawing.Size(213, 199)
-        Me.txt_ins_name.TabIndex = 72
-        Me.txt_ins_name.Text = ""
+        Me.txt_name.Font = New System.Drawing.Font("Lucida Bright", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_name.Location = New System.Drawing.Point(436, 158)
+        Me.txt_name.Name = "txt_name"
+        Me.txt_name.Size = New System.Drawing.Size(213, 199)
+        Me.txt_name.TabIndex = 72
+        Me.txt_name.Text = ""
         '
-        'txt_ins_id
+        'lbl_id
         '
-        Me.txt_ins_id.AutoSize = True
-        Me.txt_ins_id.BackColor = System.Drawing.Color.White
-        Me.txt_ins_id.Font = New System.Drawing.Font("Lucida Bright", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt_ins_id.Location = New System.Drawing.Point(484, 572)
-        Me.txt_ins_id.MaximumSize = New System.Drawing.Size(250, 0)
-        Me.txt_ins_id.Name = "txt_ins_id"
-        Me.txt_ins_id.Size = New System.Drawing.Size(17, 23)
-        Me.txt_ins_id.TabIndex = 63
-        Me.txt_ins_id.Text = "-"
+        Me.lbl_id.AutoSize = True
+        Me.lbl_id.BackColor = System.Drawing.Color.White
+        Me.lbl_id.Font = New System.Drawing.Font("Lucida Bright", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_id.Location = New System.Drawing.Point(484, 572)
+        Me.lbl_id.MaximumSize = New System.Drawing.Size(250, 0)
+        Me.lbl_id.Name = "lbl_id"
+        Me.lbl_id.Size = New System.Drawing.Size(17, 23)
+        Me.lbl_id.TabIndex = 63
+        Me.lbl_id.Text = "-"
         '
         'Label8
         '
@@ -316,15 +316,15 @@ Partial Class frm_updateproduct_mitania
         Me.ClientSize = New System.Drawing.Size(878, 656)
         Me.Controls.Add(Me.btn_delete)
         Me.Controls.Add(Me.btn_update)
-        Me.Controls.Add(Me.txt_ins_color)
-        Me.Controls.Add(Me.txt_ins_brand)
-        Me.Controls.Add(Me.txt_ins_qty)
+        Me.Controls.Add(Me.txt_color)
+        Me.Controls.Add(Me.txt_brand)
+        Me.Controls.Add(Me.txt_qty)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.Label10)
-        Me.Controls.Add(Me.txt_ins_price)
-        Me.Controls.Add(Me.txt_ins_desc)
-        Me.Controls.Add(Me.txt_ins_name)
-        Me.Controls.Add(Me.txt_ins_id)
+        Me.Controls.Add(Me.txt_price)
+        Me.Controls.Add(Me.txt_desc)
+        Me.Controls.Add(Me.txt_name)
+        Me.Controls.Add(Me.lbl_id)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.Label5)
@@ -347,16 +347,16 @@ Partial Class frm_updateproduct_mitania
 
     End Sub
 
-    Friend WithEvents txt_ins_color As RichTextBox
-    Friend WithEvents txt_ins_brand As RichTextBox
-    Friend WithEvents txt_ins_qty As RichTextBox
+    Friend WithEvents txt_color As RichTextBox
+    Friend WithEvents txt_brand As RichTextBox
+    Friend WithEvents txt_qty As RichTextBox
     Friend WithEvents Label9 As Label
     Friend WithEvents Label10 As Label
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
-    Friend WithEvents txt_ins_price As RichTextBox
-    Friend WithEvents txt_ins_desc As RichTextBox
-    Friend WithEvents txt_ins_name As RichTextBox
-    Friend WithEvents txt_ins_id As Label
+    Friend WithEvents txt_price As RichTextBox
+    Friend WithEvents txt_desc As RichTextBox
+    Friend WithEvents txt_name As RichTextBox
+    Friend WithEvents lbl_id As Label
     Friend WithEvents Label8 As Label
     Friend WithEvents Label7 As Label
     Friend WithEvents Label5 As Label

@@ -15,13 +15,13 @@ Public Class frm_updateproduct_mitania
         ' Columns 0 to 6 are read by position, so the table's column order must stay id, name,
         ' price, brand, colour, description, quantity.
         current_id = grd_product.Item(0, current_row).Value
-        txt_ins_name.Text = grd_product.Item(1, current_row).Value
-        txt_ins_price.Text = Math.Round(grd_product.Item(2, current_row).Value, 2)
-        txt_ins_brand.Text = grd_product.Item(3, current_row).Value
-        txt_ins_color.Text = grd_product.Item(4, current_row).Value
-        txt_ins_desc.Text = grd_product.Item(5, current_row).Value
-        txt_ins_qty.Text = grd_product.Item(6, current_row).Value
-        txt_ins_id.Text = current_id
+        txt_name.Text = grd_product.Item(1, current_row).Value
+        txt_price.Text = Math.Round(grd_product.Item(2, current_row).Value, 2)
+        txt_brand.Text = grd_product.Item(3, current_row).Value
+        txt_color.Text = grd_product.Item(4, current_row).Value
+        txt_desc.Text = grd_product.Item(5, current_row).Value
+        txt_qty.Text = grd_product.Item(6, current_row).Value
+        lbl_id.Text = current_id
         Try
             ' The picture is named by product id, so id 7 loads pictures/7.jpg. The default
             ' picture is shown if loading throws.
@@ -45,13 +45,13 @@ Public Class frm_updateproduct_mitania
     End Function
     Private Sub clear_fields()
         current_id = ""
-        txt_ins_id.Text = ""
-        txt_ins_name.Text = ""
-        txt_ins_price.Text = ""
-        txt_ins_brand.Text = ""
-        txt_ins_color.Text = ""
-        txt_ins_desc.Text = ""
-        txt_ins_qty.Text = ""
+        lbl_id.Text = ""
+        txt_name.Text = ""
+        txt_price.Text = ""
+        txt_brand.Text = ""
+        txt_color.Text = ""
+        txt_desc.Text = ""
+        txt_qty.Text = ""
         get_image(pic_product, defaultpicture)
     End Sub
     Private Sub btn_back_Click(sender As Object, e As EventArgs) Handles btn_back.Click
@@ -68,13 +68,13 @@ Public Class frm_updateproduct_mitania
             Dim quantity As Double
             ' Both values must parse with a '.' decimal point, such as "12.50", or nothing is
             ' written.
-            If Not Double.TryParse(txt_ins_price.Text, NumberStyles.Float, CultureInfo.InvariantCulture, price) OrElse Not Double.TryParse(txt_ins_qty.Text, NumberStyles.Float, CultureInfo.InvariantCulture, quantity) Then
+            If Not Double.TryParse(txt_price.Text, NumberStyles.Float, CultureInfo.InvariantCulture, price) OrElse Not Double.TryParse(txt_qty.Text, NumberStyles.Float, CultureInfo.InvariantCulture, quantity) Then
                 MsgBox("Please enter a valid price and quantity.")
                 Return
             End If
             ' Numbers are written with InvariantCulture so the SQL always gets '.' as the decimal
             ' point. Text fields go through sql_text.
-            run_sql_command("UPDATE TBL_PRODUCT_MITANIA SET FLD_PRODUCT_NAME = '" & sql_text(txt_ins_name.Text) & "', FLD_PRICE = " & price.ToString(CultureInfo.InvariantCulture) & ", FLD_BRAND = '" & sql_text(txt_ins_brand.Text) & "', FLD_COLOR = '" & sql_text(txt_ins_color.Text) & "', FLD_DESCRIPTION = '" & sql_text(txt_ins_desc.Text) & "', FLD_QUANTITY = " & quantity.ToString(CultureInfo.InvariantCulture) & " WHERE FLD_PRODUCT_ID = '" & sql_text(current_id) & "'")
+            run_sql_command("UPDATE TBL_PRODUCT_MITANIA SET FLD_PRODUCT_NAME = '" & sql_text(txt_name.Text) & "', FLD_PRICE = " & price.ToString(CultureInfo.InvariantCulture) & ", FLD_BRAND = '" & sql_text(txt_brand.Text) & "', FLD_COLOR = '" & sql_text(txt_color.Text) & "', FLD_DESCRIPTION = '" & sql_text(txt_desc.Text) & "', FLD_QUANTITY = " & quantity.ToString(CultureInfo.InvariantCulture) & " WHERE FLD_PRODUCT_ID = '" & sql_text(current_id) & "'")
             frm_productdetails_mitania.refresh_grid()
             Beep()
             MsgBox("You have successfully updated Product """ & current_id & """.")

@@ -90,7 +90,7 @@ Public Class tst_products_mitania
         Dim update_form = show_update_screen()
         click_row(update_form, "901")
         Assert.Equal({"Test Bag", "12.50", "Brand A", "Green", "A bag to test.", "3", "901"},
-                     {update_form.txt_ins_name.Text, update_form.txt_ins_price.Text, update_form.txt_ins_brand.Text, update_form.txt_ins_color.Text, update_form.txt_ins_desc.Text, update_form.txt_ins_qty.Text, update_form.txt_ins_id.Text})
+                     {update_form.txt_name.Text, update_form.txt_price.Text, update_form.txt_brand.Text, update_form.txt_color.Text, update_form.txt_desc.Text, update_form.txt_qty.Text, update_form.lbl_id.Text})
         Assert.Equal(New Size(5, 7), update_form.pic_product.BackgroundImage.Size)
         click_row(update_form, "902")
         Assert.NotEqual(New Size(5, 7), update_form.pic_product.BackgroundImage.Size)
@@ -100,32 +100,32 @@ Public Class tst_products_mitania
     Public Sub update_writes_the_fields_and_refreshes_both_grids()
         Dim update_form = show_update_screen()
         click_row(update_form, "901")
-        update_form.txt_ins_name.Text = "O'Neil"
-        update_form.txt_ins_price.Text = "15.25"
-        update_form.txt_ins_qty.Text = "4"
+        update_form.txt_name.Text = "O'Neil"
+        update_form.txt_price.Text = "15.25"
+        update_form.txt_qty.Text = "4"
         click_answering(update_form.btn_update, DialogResult.OK)
         Dim row As DataRow = product_901()
         Assert.Equal({"O'Neil", "15.25", "4"}, {row("FLD_PRODUCT_NAME"), row("FLD_PRICE").ToString(), row("FLD_QUANTITY").ToString()})
         For Each grid In {forms.frm_productdetails_mitania.grd_product, update_form.grd_product}
             Assert.Equal("O'Neil", grid.Item(1, ids(grid).IndexOf("901")).Value)
         Next
-        Assert.Equal("", update_form.txt_ins_id.Text & update_form.txt_ins_name.Text)
+        Assert.Equal("", update_form.lbl_id.Text & update_form.txt_name.Text)
     End Sub
 
     <Fact>
     Public Sub update_writes_nothing_without_a_row_or_with_numbers_that_do_not_parse()
         Dim update_form = show_update_screen()
-        update_form.txt_ins_name.Text = "Changed"
-        update_form.txt_ins_price.Text = "1"
-        update_form.txt_ins_qty.Text = "1"
+        update_form.txt_name.Text = "Changed"
+        update_form.txt_price.Text = "1"
+        update_form.txt_qty.Text = "1"
         click_answering(update_form.btn_update, DialogResult.OK)
-        Assert.Equal("Changed", update_form.txt_ins_name.Text)
+        Assert.Equal("Changed", update_form.txt_name.Text)
         click_row(update_form, "901")
-        update_form.txt_ins_name.Text = "Changed"
-        update_form.txt_ins_price.Text = "12,50"
+        update_form.txt_name.Text = "Changed"
+        update_form.txt_price.Text = "12,50"
         click_answering(update_form.btn_update, DialogResult.OK)
-        update_form.txt_ins_price.Text = "12.50"
-        update_form.txt_ins_qty.Text = ""
+        update_form.txt_price.Text = "12.50"
+        update_form.txt_qty.Text = ""
         click_answering(update_form.btn_update, DialogResult.OK)
         Assert.Equal("Test Bag", product_901()("FLD_PRODUCT_NAME"))
     End Sub
